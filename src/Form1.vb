@@ -1,0 +1,54 @@
+Public Class Form1
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+
+        On Error Resume Next
+
+        TextBox1.Text = ""
+
+        Dim tempstr1 As String
+
+        Dim tempbool1 As Boolean
+
+        If R1.Checked = True Then
+            tempbool1 = True
+        Else
+            tempbool1 = False
+        End If
+
+        ' Only R2 decides the order and always overwrites the R1 result, so with neither checked
+        ' the list runs forward.
+        If R2.Checked = True Then
+            tempbool1 = False
+        Else
+            tempbool1 = True
+        End If
+
+        F1.ShowDialog()
+
+        Dim mydir As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(F1.SelectedPath)
+
+        Dim myfile As System.IO.FileInfo
+
+        For Each myfile In mydir.GetFiles
+
+            If C1.Checked = True Then
+                tempstr1 = myfile.Name
+            Else
+                ' Keeps the text before the first dot: "a.b.txt" gives "a".
+                tempstr1 = Split(myfile.Name, ".")(0)
+            End If
+
+            If tempbool1 = True Then
+                TextBox1.Text = TextBox1.Text & tempstr1 & vbNewLine
+            Else
+                TextBox1.Text = tempstr1 & vbNewLine & TextBox1.Text
+            End If
+
+        Next
+
+        ' Drops the trailing line break before copying.
+        TextBox1.Text = Microsoft.VisualBasic.Left(TextBox1.Text, Len(TextBox1.Text) - Len(vbNewLine))
+        Clipboard.SetText(TextBox1.Text)
+
+    End Sub
+End Class
