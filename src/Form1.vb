@@ -29,13 +29,13 @@ Public Class Form1
 
         Dim myfile As System.IO.FileInfo
 
-        For Each myfile In mydir.GetFiles
+        For Each myfile In mydir.GetFiles.OrderBy(Function(f) f.Name)
 
             If C1.Checked = True Then
                 tempstr1 = myfile.Name
             Else
-                ' Keeps the text before the first dot: "a.b.txt" gives "a".
-                tempstr1 = Split(myfile.Name, ".")(0)
+                ' Drops only the suffix: "a.b.txt" gives "a.b".
+                tempstr1 = System.IO.Path.GetFileNameWithoutExtension(myfile.Name)
             End If
 
             If tempbool1 = True Then

@@ -1,0 +1,60 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class Form1Tests
+
+    ' Shows a new Form1, presses 选择路径 and answers the folder dialog with its accept or cancel button.
+    Private Shared Function ChooseFolder(folder As String, accept As Boolean, Optional reverse As Boolean = False, Optional suffix As Boolean = False) As String
+        Using form As New GetFileName.Form1
+            form.Show()
+            form.R2.Checked = reverse
+            form.C1.Checked = suffix
+            form.F1.SelectedPath = folder
+            Dim answer As New Timer With {.Interval = 200}
+            AddHandler answer.Tick,
+                Sub()
+                    For Each dialog As Form In Application.OpenForms
+                        If dialog IsNot form Then
+                            answer.Stop()
+                            If accept Then dialog.AcceptButton.PerformClick() Else dialog.CancelButton.PerformClick()
+                            Exit For
+                        End If
+                    Next
+                End Sub
+            answer.Start()
+            form.Button1.PerformClick()
+            answer.Dispose()
+            Return form.TextBox1.Text
+        End Using
+    End Function
+
+    Private Shared Function MakeFolder() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        For Each name As String In {"d.log", "b.txt", "c", "a.b.txt"}
+            File.WriteAllText(Path.Combine(folder, name), "")
+        Next
+        Return folder
+    End Function
+
+    <Fact>
+    Public Sub ListsNamesWithoutSuffixInNameOrderAndCopiesThem()
+        Dim text As String = ChooseFolder(MakeFolder(), True)
+
+        Assert.Equal(String.Join(vbNewLine, "a.b", "b", "c", "d"), text)
+        Assert.Equal(text, Clipboard.GetText())
+    End Sub
+
+    <Fact>
+    Public Sub ListsFullNamesInReverseNameOrderWithSuffix()
+        Dim text As String = ChooseFolder(MakeFolder(), True, reverse:=True, suffix:=True)
+
+        Assert.Equal(String.Join(vbNewLine, "d.log", "c", "b.txt", "a.b.txt"), text)
+    End Sub
+
+    <Fact>
+    Public Sub CancelledDialogLeavesTheBoxEmpty()
+        Assert.Equal("", ChooseFolder("", False))
+    End Sub
+End Class
