@@ -23,7 +23,7 @@ Public Class Form1
             tempbool1 = True
         End If
 
-        F1.ShowDialog()
+        If F1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Dim mydir As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(F1.SelectedPath)
 
