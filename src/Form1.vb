@@ -5,22 +5,22 @@ Public Class Form1
 
         TextBox1.Text = ""
 
-        Dim tempstr1 As String
+        Dim filename As String
 
-        Dim tempbool1 As Boolean
+        Dim forward As Boolean
 
         If R1.Checked = True Then
-            tempbool1 = True
+            forward = True
         Else
-            tempbool1 = False
+            forward = False
         End If
 
         ' Only R2 decides the order and always overwrites the R1 result, so with neither checked
         ' the list runs forward.
         If R2.Checked = True Then
-            tempbool1 = False
+            forward = False
         Else
-            tempbool1 = True
+            forward = True
         End If
 
         If F1.ShowDialog() <> DialogResult.OK Then Exit Sub
@@ -32,16 +32,16 @@ Public Class Form1
         For Each myfile In mydir.GetFiles.OrderBy(Function(f) f.Name)
 
             If C1.Checked = True Then
-                tempstr1 = myfile.Name
+                filename = myfile.Name
             Else
                 ' Drops only the suffix: "a.b.txt" gives "a.b".
-                tempstr1 = System.IO.Path.GetFileNameWithoutExtension(myfile.Name)
+                filename = System.IO.Path.GetFileNameWithoutExtension(myfile.Name)
             End If
 
-            If tempbool1 = True Then
-                TextBox1.Text = TextBox1.Text & tempstr1 & vbNewLine
+            If forward = True Then
+                TextBox1.Text = TextBox1.Text & filename & vbNewLine
             Else
-                TextBox1.Text = tempstr1 & vbNewLine & TextBox1.Text
+                TextBox1.Text = filename & vbNewLine & TextBox1.Text
             End If
 
         Next
